@@ -1,0 +1,41 @@
+' What the forms need of Windows Forms that Mono's implementation (the runtime here) does differently; on .NET
+' Framework each of these does what the framework already did.
+
+Partial Class Form1
+
+    ' Mono's grid takes the first row that arrives in an empty bound list for its new row, so it is bound once the rows are loaded.
+    Protected Overrides Sub OnLoad(e As EventArgs)
+        Dim source = Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.DataSource
+        Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.DataSource = Nothing
+        MyBase.OnLoad(e)
+        Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.DataSource = source
+    End Sub
+
+    ' Mono's Validate does nothing: like .NET's, it commits the cell being edited.
+    Public Shadows Function Validate() As Boolean
+        Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.EndEdit()
+        Return MyBase.Validate()
+    End Function
+End Class
+
+Partial Class Form2
+
+    ' Mono's BindingSource.AddNew leaves the position where it was: like .NET's, Add new shows the new record.
+    Protected Overrides Sub OnLoad(e As EventArgs)
+        AddHandler Me.BindingNavigatorAddNewItem.Click, Sub() Me.Rider_Stacker_Sales_Tool_TranslationBindingSource.MoveLast()
+        MyBase.OnLoad(e)
+    End Sub
+
+    ' Mono's Validate does nothing and its EndEdit reads no box: like .NET's, every changed box goes into the current record.
+    Public Shadows Function Validate() As Boolean
+        Dim record As DataRowView = Me.Rider_Stacker_Sales_Tool_TranslationBindingSource.Current
+        For Each box As Control In Me.Controls
+            For Each binding As Binding In box.DataBindings
+                If record IsNot Nothing AndAlso box.Text <> record(binding.BindingMemberInfo.BindingField).ToString() Then
+                    binding.WriteValue()
+                End If
+            Next
+        Next
+        Return MyBase.Validate()
+    End Function
+End Class
