@@ -1,0 +1,39 @@
+#!/usr/bin/env bash
+# Builds the program, its tests and the stand-ins in stubs/, starts the stand-ins in the background (stopped on exit),
+# then runs every test (./run.sh test) or starts the program (./run.sh start).
+set -euo pipefail
+cd "$(dirname "$0")"
+for project in stubs/SqlServerStandIn stubs/TranslatorStandIn tests; do
+    dotnet build "$project" -nologo -v quiet
+done
+
+# The stand-ins listen where App.config points the program; the tests get a database of their own.
+port=$(grep -o '127\.0\.0\.1,[0-9]*' src/App.config | head -n 1 | cut -d, -f2)
+endpoint=$(grep -o 'http://127\.0\.0\.1:[0-9]*' src/App.config | head -n 1)/
+database=VNA_Production_Slots.db
+[ "${1:-}" = test ] && database=$(mktemp -d)/VNA_Production_Slots.db
+dotnet stubs/SqlServerStandIn/bin/Debug/net10.0/SqlServerStandIn.dll "$port" "$database" src/Rider_Stacker_Sales_Tool_Translation.sql &
+sql_server=$!
+dotnet stubs/TranslatorStandIn/bin/Debug/net10.0/TranslatorStandIn.dll "$endpoint" &
+translator=$!
+trap 'kill $sql_server $translator' EXIT
+for attempt in $(seq 100); do
+    (echo > "/dev/tcp/127.0.0.1/$port") 2> /dev/null && curl -s -o /dev/null "$endpoint" && break
+    sleep 0.2
+done
+
+# Windows under Xvfb where there is no display; no standard input, as a Windows program has no console.
+display=()
+[ -n "${DISPLAY:-}" ] || display=(xvfb-run -a)
+export MONO_IOMAP=all
+case "${1:-}" in
+    test)
+        packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
+        "${display[@]}" mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
+            tests/bin/Debug/net48/SalesToolLanguage.Tests.dll -parallel none < /dev/null ;;
+    start)
+        "${display[@]}" mono src/bin/Debug/net48/SalesToolLanguage.exe < /dev/null ;;
+    *)
+        echo "usage: ./run.sh test|start" >&2
+        exit 2 ;;
+esac

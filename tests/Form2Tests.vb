@@ -1,0 +1,39 @@
+Public Class Form2Tests
+
+    ' Form2 as the program opens it: Form1's Edit button.
+    Private Shared Function OpenEditor(form As Form1) As Form2
+        form.Show()
+        form.Button1.PerformClick()
+        Return Application.OpenForms.OfType(Of Form2)().Single()
+    End Function
+
+    <Fact>
+    Public Sub EditOpensForm2WhoseSaveDataWritesTheRecordsAddedEditedAndDeleted()
+        Reset({1, "Home", "Good morning"}, {2, "Home", "Good night"})
+        Using form As New Form1(), editor = OpenEditor(form)
+            editor.BindingNavigatorMoveNextItem.PerformClick()
+            Assert.Equal("2", editor.IDTextBox.Text)
+            editor.ENTextBox.Text = "Good evening"
+            editor.Rider_Stacker_Sales_Tool_TranslationBindingNavigatorSaveItem.PerformClick()
+            editor.BindingNavigatorMoveFirstItem.PerformClick()
+            editor.BindingNavigatorDeleteItem.PerformClick()
+            editor.BindingNavigatorAddNewItem.PerformClick()
+            editor.IDTextBox.Text = "5"
+            editor.ENTextBox.Text = "Welcome"
+            editor.Rider_Stacker_Sales_Tool_TranslationBindingNavigatorSaveItem.PerformClick()
+        End Using
+        Assert.Equal({"2=Good evening", "5=Welcome"}, Table("EN"))
+    End Sub
+
+    ' The four language buttons differ only in their language code.
+    <Fact>
+    Public Sub FrenchFillsItsBoxWithTheTranslationOfTheEnglishTextAndSaveDataKeepsIt()
+        Reset({1, "Home", "Good morning"})
+        Using form As New Form1(), editor = OpenEditor(form)
+            editor.Button1.PerformClick()
+            Assert.Equal("Bonjour", editor.FRTextBox.Text)
+            editor.Rider_Stacker_Sales_Tool_TranslationBindingNavigatorSaveItem.PerformClick()
+        End Using
+        Assert.Equal({"1=Bonjour"}, Table("FR"))
+    End Sub
+End Class
