@@ -16,23 +16,28 @@ dotnet stubs/SqlServerStandIn/bin/Debug/net10.0/SqlServerStandIn.dll "$port" "$d
 sql_server=$!
 dotnet stubs/TranslatorStandIn/bin/Debug/net10.0/TranslatorStandIn.dll "$endpoint" &
 translator=$!
-trap 'kill $sql_server $translator' EXIT
+trap 'kill $sql_server $translator ${xvfb:-}' EXIT
 for attempt in $(seq 100); do
     (echo > "/dev/tcp/127.0.0.1/$port") 2> /dev/null && curl -s -o /dev/null "$endpoint" && break
     sleep 0.2
 done
 
-# Windows under Xvfb where there is no display; no standard input, as a Windows program has no console.
-display=()
-[ -n "${DISPLAY:-}" ] || display=(xvfb-run -a)
+# Windows under Xvfb, on a display it picks, where there is none; no standard input, as a Windows program has no console.
+if [ -z "${DISPLAY:-}" ]; then
+    display_number=$(mktemp)
+    Xvfb -displayfd 3 -nolisten tcp -screen 0 1600x900x24 3> "$display_number" 2> /dev/null &
+    xvfb=$!
+    while [ ! -s "$display_number" ] && kill -0 "$xvfb" 2> /dev/null; do sleep 0.1; done
+    export DISPLAY=:$(cat "$display_number")
+fi
 export MONO_IOMAP=all
 case "${1:-}" in
     test)
         packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
-        "${display[@]}" mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
+        mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
             tests/bin/Debug/net48/SalesToolLanguage.Tests.dll -parallel none < /dev/null ;;
     start)
-        "${display[@]}" mono src/bin/Debug/net48/SalesToolLanguage.exe < /dev/null ;;
+        mono src/bin/Debug/net48/SalesToolLanguage.exe < /dev/null ;;
     *)
         echo "usage: ./run.sh test|start" >&2
         exit 2 ;;
