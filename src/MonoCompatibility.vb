@@ -9,6 +9,7 @@ Partial Class Form1
         Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.DataSource = Nothing
         MyBase.OnLoad(e)
         Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.DataSource = source
+        FitButtons(Me)
     End Sub
 
     ' Mono's Validate does nothing: like .NET's, it commits the cell being edited.
@@ -24,6 +25,7 @@ Partial Class Form2
     Protected Overrides Sub OnLoad(e As EventArgs)
         AddHandler Me.BindingNavigatorAddNewItem.Click, Sub() Me.Rider_Stacker_Sales_Tool_TranslationBindingSource.MoveLast()
         MyBase.OnLoad(e)
+        FitButtons(Me)
     End Sub
 
     ' Mono's Validate does nothing and its EndEdit reads no box: like .NET's, every changed box goes into the current record.
@@ -39,3 +41,13 @@ Partial Class Form2
         Return MyBase.Validate()
     End Function
 End Class
+
+Module MonoCompatibility
+
+    ' Mono scales the forms' buttons below the height their label needs, and then draws no label.
+    Sub FitButtons(form As Form)
+        For Each button In form.Controls.OfType(Of Button)()
+            button.Height = Math.Max(button.Height, button.Font.Height + 10)
+        Next
+    End Sub
+End Module
