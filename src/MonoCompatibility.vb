@@ -1,5 +1,5 @@
-' What the forms need of Windows Forms that Mono's implementation (the runtime here) does differently; on .NET
-' Framework each of these does what the framework already did.
+' Where Mono's Windows Forms (the runtime here) does otherwise than .NET Framework's, each piece below makes the forms
+' behave as they do on .NET Framework.
 
 Partial Class Form1
 
