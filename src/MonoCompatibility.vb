@@ -1,15 +1,16 @@
 ' Where Mono's Windows Forms (the runtime here) does otherwise than .NET Framework's, each piece below makes the forms
-' behave as they do on .NET Framework.
+' behave as they do on .NET Framework, or as near as Mono allows.
 
 Partial Class Form1
 
-    ' Mono's grid takes the first row that arrives in an empty bound list for its new row, so it is bound once the rows are loaded.
     Protected Overrides Sub OnLoad(e As EventArgs)
-        Dim source = Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.DataSource
-        Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.DataSource = Nothing
+        ' Mono's grid mistakes a row that joins the list for its new-row line, which loses rows on load and ends the
+        ' program when that line is clicked: under Mono, rows are added with the navigator's Add new alone.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.AllowUserToAddRows = False
+        End If
+        Adjust(Me, Me.Rider_Stacker_Sales_Tool_TranslationBindingNavigator)
         MyBase.OnLoad(e)
-        Me.Rider_Stacker_Sales_Tool_TranslationDataGridView.DataSource = source
-        FitButtons(Me)
     End Sub
 
     ' Mono's Validate does nothing: like .NET's, it commits the cell being edited.
@@ -21,11 +22,9 @@ End Class
 
 Partial Class Form2
 
-    ' Mono's BindingSource.AddNew leaves the position where it was: like .NET's, Add new shows the new record.
     Protected Overrides Sub OnLoad(e As EventArgs)
-        AddHandler Me.BindingNavigatorAddNewItem.Click, Sub() Me.Rider_Stacker_Sales_Tool_TranslationBindingSource.MoveLast()
+        Adjust(Me, Me.Rider_Stacker_Sales_Tool_TranslationBindingNavigator)
         MyBase.OnLoad(e)
-        FitButtons(Me)
     End Sub
 
     ' Mono's Validate does nothing and its EndEdit reads no box: like .NET's, every changed box goes into the current record.
@@ -44,8 +43,10 @@ End Class
 
 Module MonoCompatibility
 
-    ' Mono scales the forms' buttons below the height their label needs, and then draws no label.
-    Sub FitButtons(form As Form)
+    Sub Adjust(form As Form, navigator As BindingNavigator)
+        ' Mono's BindingSource.AddNew leaves the position where it was: like .NET's, Add new shows the new record.
+        AddHandler navigator.AddNewItem.Click, Sub() navigator.BindingSource.MoveLast()
+        ' Mono scales the buttons below the height their label needs, and then draws no label.
         For Each button In form.Controls.OfType(Of Button)()
             button.Height = Math.Max(button.Height, button.Font.Height + 10)
         Next
