@@ -22,23 +22,22 @@ End Class
 
 Partial Class Form2
 
+    ' Mono's bindings write a box into its record only when the box loses focus, which neither the navigator nor Save
+    ' Data brings about: like .NET's, what is typed or translated into a box goes into the current record.
     Protected Overrides Sub OnLoad(e As EventArgs)
         Adjust(Me, Me.Rider_Stacker_Sales_Tool_TranslationBindingNavigator)
-        MyBase.OnLoad(e)
-    End Sub
-
-    ' Mono's Validate does nothing and its EndEdit reads no box: like .NET's, every changed box goes into the current record.
-    Public Shadows Function Validate() As Boolean
-        Dim record As DataRowView = Me.Rider_Stacker_Sales_Tool_TranslationBindingSource.Current
         For Each box As Control In Me.Controls
             For Each binding As Binding In box.DataBindings
-                If record IsNot Nothing AndAlso box.Text <> record(binding.BindingMemberInfo.BindingField).ToString() Then
-                    binding.WriteValue()
-                End If
+                AddHandler box.TextChanged, Sub()
+                                                Dim record As DataRowView = Me.Rider_Stacker_Sales_Tool_TranslationBindingSource.Current
+                                                If record IsNot Nothing AndAlso box.Text <> record(binding.BindingMemberInfo.BindingField).ToString() Then
+                                                    binding.WriteValue()
+                                                End If
+                                            End Sub
             Next
         Next
-        Return MyBase.Validate()
-    End Function
+        MyBase.OnLoad(e)
+    End Sub
 End Class
 
 Module MonoCompatibility

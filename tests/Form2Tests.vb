@@ -14,7 +14,6 @@ Public Class Form2Tests
             editor.BindingNavigatorMoveNextItem.PerformClick()
             Assert.Equal("2", editor.IDTextBox.Text)
             editor.ENTextBox.Text = "Good evening"
-            editor.Rider_Stacker_Sales_Tool_TranslationBindingNavigatorSaveItem.PerformClick()
             editor.BindingNavigatorMoveFirstItem.PerformClick()
             editor.BindingNavigatorDeleteItem.PerformClick()
             editor.BindingNavigatorAddNewItem.PerformClick()
