@@ -51,3 +51,17 @@ Module MonoCompatibility
         Next
     End Sub
 End Module
+
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        ' Mono's Windows Forms ends the program on an exception that no handler takes, such as a save the table or the
+        ' database refuses: like .NET's, it shows the exception in a ThreadExceptionDialog, from which the user can go on.
+        Private Sub ShowUnhandledExceptions(sender As Object, e As ApplicationServices.StartupEventArgs) Handles Me.Startup
+            If Type.GetType("Mono.Runtime") IsNot Nothing Then
+                AddHandler System.Windows.Forms.Application.ThreadException, Sub(source, args) Call New ThreadExceptionDialog(args.Exception).ShowDialog()
+            End If
+        End Sub
+    End Class
+End Namespace
