@@ -22,12 +22,17 @@ for attempt in $(seq 100); do
     sleep 0.2
 done
 
-# Windows under Xvfb, on a display it picks, where there is none; no standard input, as a Windows program has no console.
-if [ -z "${DISPLAY:-}" ]; then
+# Windows under an Xvfb of their own, on a display it picks, for the tests and where there is no display; it is tried
+# three times, and its messages are shown if it never starts. No standard input, as a Windows program has no console.
+if [ "${1:-}" = test ] || [ -z "${DISPLAY:-}" ]; then
     display_number=$(mktemp)
-    Xvfb -displayfd 3 -nolisten tcp -screen 0 1600x900x24 3> "$display_number" 2> /dev/null &
-    xvfb=$!
-    while [ ! -s "$display_number" ] && kill -0 "$xvfb" 2> /dev/null; do sleep 0.1; done
+    for attempt in 1 2 3; do
+        Xvfb -displayfd 3 -nolisten tcp -screen 0 1600x900x24 3> "$display_number" 2> "$display_number.log" &
+        xvfb=$!
+        while [ ! -s "$display_number" ] && kill -0 "$xvfb" 2> /dev/null; do sleep 0.1; done
+        [ -s "$display_number" ] && break
+    done
+    [ -s "$display_number" ] || { cat "$display_number.log" >&2; echo "Xvfb did not start" >&2; exit 1; }
     export DISPLAY=:$(cat "$display_number")
 fi
 export MONO_IOMAP=all
