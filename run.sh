@@ -23,7 +23,7 @@ for attempt in $(seq 100); do
 done
 
 # Windows under an Xvfb of their own, on a display it picks, for the tests and where there is no display; it is tried
-# three times, and its messages are shown if it never starts. No standard input, as a Windows program has no console.
+# three times, and its messages are shown if it never starts.
 if [ "${1:-}" = test ] || [ -z "${DISPLAY:-}" ]; then
     display_number=$(mktemp)
     for attempt in 1 2 3; do
@@ -40,9 +40,9 @@ case "${1:-}" in
     test)
         packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
         mono "$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" \
-            tests/bin/Debug/net48/SalesToolLanguage.Tests.dll -parallel none < /dev/null ;;
+            tests/bin/Debug/net48/SalesToolLanguage.Tests.dll -parallel none ;;
     start)
-        mono src/bin/Debug/net48/SalesToolLanguage.exe < /dev/null ;;
+        mono src/bin/Debug/net48/SalesToolLanguage.exe ;;
     *)
         echo "usage: ./run.sh test|start" >&2
         exit 2 ;;

@@ -34,8 +34,6 @@ Public Class Form2
         Dim original_text = ENTextBox.Text
         Dim translations As New Translator
         translations.translate(source_language, translated_language, original_text)
-        Console.WriteLine("Press Enter to exit")
-        Console.ReadLine()
         ' The result arrives through GlobalVariables.TranslatedString, not a return value, so this
         ' read must follow translate.
         FRTextBox.Text = GlobalVariables.TranslatedString

@@ -28,9 +28,12 @@ Public Class Form2Tests
     <Fact>
     Public Sub FrenchFillsItsBoxWithTheTranslationOfTheEnglishTextAndSaveDataKeepsIt()
         Reset({1, "Home", "Good morning"})
+        Console.SetIn(New IO.StringReader("typed at the console"))
         Using form As New Form1(), editor = OpenEditor(form)
             editor.Button1.PerformClick()
             Assert.Equal("Bonjour", editor.FRTextBox.Text)
+            ' French waits for no console input: the line is still there to read.
+            Assert.Equal("typed at the console", Console.ReadLine())
             editor.Rider_Stacker_Sales_Tool_TranslationBindingNavigatorSaveItem.PerformClick()
         End Using
         Assert.Equal({"1=Bonjour"}, Table("FR"))
